@@ -1,9 +1,9 @@
 Public Class Form1
-    Dim TestPanel As SYVIRELAutoFlowButtonsPanel.PanelDrawer
-    Dim LeftPanel As SYVIRELAutoFlowButtonsPanel.PanelDrawer
+    Dim TestPanel As SYVIRELAutoFlowButtonsPanel.Panel
+    Dim LeftPanel As SYVIRELAutoFlowButtonsPanel.Panel
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        TestPanel = New SYVIRELAutoFlowButtonsPanel.PanelDrawer(Me)
+        TestPanel = New SYVIRELAutoFlowButtonsPanel.Panel(Me)
         TestPanel.Name = "TestPanel"
         ' Me.Height is the outer window height, title bar and borders included, so it is larger
         ' than the 569-pixel client height.
@@ -23,7 +23,7 @@ Public Class Form1
             TestPanel.Buttons.Add(btn)
         Next
 
-        LeftPanel = New SYVIRELAutoFlowButtonsPanel.PanelDrawer(Me)
+        LeftPanel = New SYVIRELAutoFlowButtonsPanel.Panel(Me)
         LeftPanel.Name = "LeftPanel"
         LeftPanel.Height = Me.Height - 10
         LeftPanel.Width = 520

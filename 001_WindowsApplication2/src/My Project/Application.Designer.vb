@@ -1,0 +1,12 @@
+Namespace My
+
+    ''' <summary>
+    ''' The application framework's start: Form1 is the main form.
+    ''' </summary>
+    Partial Friend Class MyApplication
+
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.WindowsApplication2.Form1
+        End Sub
+    End Class
+End Namespace
