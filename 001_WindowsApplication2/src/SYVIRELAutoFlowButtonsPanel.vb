@@ -266,8 +266,8 @@ Public Class SYVIRELAutoFlowButtonsPanel
             Me.AutoScroll = True
         End Sub
         ''' <summary>
-        ''' Click handler for every button, and the relayout entry point for the helpers. The sender
-        ''' is the button whose area is toggled or opened.
+        ''' Click handler for every button. The sender is the button whose area is toggled or
+        ''' opened; ReArrange then restacks the buttons.
         ''' </summary>
         Friend Sub ArrangeAll(sender As SYVIRELButton, e As EventArgs)
             If PanelVariables.LayoutVeiw = LayoutView.MultiView Then
@@ -275,23 +275,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
                 ' are.
                 sender.InnerPanel.Visible = Not sender.InnerPanel.Visible
                 sender.InnerPanel.Top = sender.Bottom + 1
-                ' Restacks from the second button down. Each button goes one pixel below the
-                ' previous area if that area is visible, otherwise one pixel below the previous
-                ' button. Example with 20-pixel buttons and 50-pixel areas: button 0 at 0 ends at
-                ' 20; its area at 21 ends at 71; button 1 goes to 72, or to 21 if area 0 is
-                ' hidden.
-                For SenderCurrentIndex As Int16 = 1 To (Buttons.Count - 1)
-                    Dim CurrentSender As SYVIRELButton = InnerFlowButtons.Item(SenderCurrentIndex - 1)
-                    If CurrentSender IsNot Nothing Then
-                        If CurrentSender.InnerPanel.Visible = True Then
-                            InnerFlowButtons(SenderCurrentIndex).Top = CurrentSender.InnerPanel.Bottom + 1
-                        Else
-                            InnerFlowButtons(SenderCurrentIndex).Top = CurrentSender.Bottom + 1
-                        End If
-                    End If
-                    ' The area is moved after its button so it follows the new position.
-                    InnerFlowButtons(SenderCurrentIndex).InnerPanel.Top = InnerFlowButtons(SenderCurrentIndex).Bottom + 1
-                Next
             Else
                 ' An area that is already open stays open in SingleView; clicking it again changes
                 ' nothing.
@@ -306,19 +289,8 @@ Public Class SYVIRELAutoFlowButtonsPanel
                     If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then PreViewedButton.BackgroundImage = StateImages.MainImage
                 End If
                 PreViewedButton = sender
-                ' Same restacking as in MultiView, now with only one visible area.
-                For SenderCurrentIndex As Int16 = 1 To (Buttons.Count - 1)
-                    Dim CurrentSender As SYVIRELButton = InnerFlowButtons.Item(SenderCurrentIndex - 1)
-                    If CurrentSender IsNot Nothing Then
-                        If CurrentSender.InnerPanel.Visible = True Then
-                            InnerFlowButtons(SenderCurrentIndex).Top = CurrentSender.InnerPanel.Bottom + 1
-                        Else
-                            InnerFlowButtons(SenderCurrentIndex).Top = CurrentSender.Bottom + 1
-                        End If
-                    End If
-                    InnerFlowButtons(SenderCurrentIndex).InnerPanel.Top = InnerFlowButtons(SenderCurrentIndex).Bottom + 1
-                Next
             End If
+            ReArrange()
         End Sub
 
         Public ReadOnly Property Settings As Settings
@@ -349,11 +321,26 @@ Public Class SYVIRELAutoFlowButtonsPanel
         End Property
 
         ''' <summary>
-        ''' Needs at least one button. Item 0 is passed as sender, so in MultiView its area is
-        ''' toggled as part of the relayout, and in SingleView it becomes the open one.
+        ''' Restacks the buttons and areas as they stand; no area is opened or closed.
         ''' </summary>
         Public Sub ReArrange()
-            ArrangeAll(InnerFlowButtons.Item(0), New EventArgs)
+            ' Restacks from the second button down. Each button goes one pixel below the
+            ' previous area if that area is visible, otherwise one pixel below the previous
+            ' button. Example with 20-pixel buttons and 50-pixel areas: button 0 at 0 ends at
+            ' 20; its area at 21 ends at 71; button 1 goes to 72, or to 21 if area 0 is
+            ' hidden.
+            For SenderCurrentIndex As Int16 = 1 To (Buttons.Count - 1)
+                Dim CurrentSender As SYVIRELButton = InnerFlowButtons.Item(SenderCurrentIndex - 1)
+                If CurrentSender IsNot Nothing Then
+                    If CurrentSender.InnerPanel.Visible = True Then
+                        InnerFlowButtons(SenderCurrentIndex).Top = CurrentSender.InnerPanel.Bottom + 1
+                    Else
+                        InnerFlowButtons(SenderCurrentIndex).Top = CurrentSender.Bottom + 1
+                    End If
+                End If
+                ' The area is moved after its button so it follows the new position.
+                InnerFlowButtons(SenderCurrentIndex).InnerPanel.Top = InnerFlowButtons(SenderCurrentIndex).Bottom + 1
+            Next
         End Sub
     End Class
 
@@ -417,9 +404,7 @@ Public Class SYVIRELAutoFlowButtonsPanel
         Public Sub Hide(Index As Integer)
             If Index >= _Parent.Buttons.Count Then Exit Sub
             _Parent.InnerFlowButtons.Item(Index).Hide()
-            ' Passing the button as sender means that in MultiView its area is toggled, and in
-            ' SingleView it becomes the open one.
-            _Parent.ArrangeAll(_Parent.InnerFlowButtons.Item(Index), New EventArgs)
+            _Parent.ReArrange()
         End Sub
         Public ReadOnly Property Count As Integer
             Get
@@ -430,14 +415,14 @@ Public Class SYVIRELAutoFlowButtonsPanel
         Public Sub SetWidth(Index As Integer, Width As Integer)
             If Index >= _Parent.Buttons.Count Then Exit Sub
             _Parent.InnerFlowButtons.Item(Index).Width = Width
-            ' Relayout after the size change, with the same sender effect as Hide.
-            _Parent.ArrangeAll(_Parent.InnerFlowButtons.Item(Index), New EventArgs)
+            ' Relayout after the size change.
+            _Parent.ReArrange()
         End Sub
 
         Public Sub SetHeight(Index As Integer, Height As Integer)
             If Index >= _Parent.Buttons.Count Then Exit Sub
             _Parent.InnerFlowButtons.Item(Index).Height = Height
-            _Parent.ArrangeAll(_Parent.InnerFlowButtons.Item(Index), New EventArgs)
+            _Parent.ReArrange()
         End Sub
         Public Sub Insert(Index As Integer, Button As SYVIRELButton)
             _Parent.InnerFlowButtons.Insert(Index, Button)
@@ -472,13 +457,13 @@ Public Class SYVIRELAutoFlowButtonsPanel
             ' Indexes outside 0 to Count - 1 are ignored.
             If Index >= _Parent.Buttons.Count Or Index < 0 Then Exit Sub
             _Parent.InnerFlowButtons.Item(Index).InnerPanel.Width = Width
-            _Parent.ArrangeAll(_Parent.InnerFlowButtons.Item(Index), New EventArgs)
+            _Parent.ReArrange()
         End Sub
 
         Public Sub SetPanelHeight(Index As Integer, Height As Integer)
             If Index >= _Parent.Buttons.Count Or Index < 0 Then Exit Sub
             _Parent.InnerFlowButtons.Item(Index).InnerPanel.Height = Height
-            _Parent.ArrangeAll(_Parent.InnerFlowButtons.Item(Index), New EventArgs)
+            _Parent.ReArrange()
         End Sub
 
         Sub New(Parent As Panel)
