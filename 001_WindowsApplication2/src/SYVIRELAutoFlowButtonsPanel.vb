@@ -324,6 +324,8 @@ Public Class SYVIRELAutoFlowButtonsPanel
         ''' Restacks the buttons and areas as they stand; no area is opened or closed.
         ''' </summary>
         Public Sub ReArrange()
+            ' The first button stays at the top of the scrolled content.
+            If Buttons.Count > 0 Then InnerFlowButtons.Item(0).Top = AutoScrollPosition.Y
             ' Restacks from the second button down. Each button goes one pixel below the
             ' previous area if that area is visible, otherwise one pixel below the previous
             ' button. Example with 20-pixel buttons and 50-pixel areas: button 0 at 0 ends at
@@ -396,10 +398,15 @@ Public Class SYVIRELAutoFlowButtonsPanel
         End Sub
 
         Public Sub Remove(index As Integer)
-            _Parent.InnerFlowButtons.RemoveAt(index)
+            Remove(_Parent.InnerFlowButtons.Item(index))
         End Sub
+        ''' <summary>
+        ''' Leaving the container takes the button's area with it, and the stack closes up.
+        ''' </summary>
         Public Sub Remove(Button As SYVIRELButton)
             _Parent.InnerFlowButtons.Remove(Button)
+            _Parent.Controls.Remove(Button)
+            _Parent.ReArrange()
         End Sub
         Public Sub Hide(Index As Integer)
             If Index >= _Parent.Buttons.Count Then Exit Sub
@@ -424,13 +431,22 @@ Public Class SYVIRELAutoFlowButtonsPanel
             _Parent.InnerFlowButtons.Item(Index).Height = Height
             _Parent.ReArrange()
         End Sub
+        ''' <summary>
+        ''' Add places, sizes and wires the button as the last one; it then moves to Index in the
+        ''' stack.
+        ''' </summary>
         Public Sub Insert(Index As Integer, Button As SYVIRELButton)
+            Add(Button)
+            _Parent.InnerFlowButtons.Remove(Button)
             _Parent.InnerFlowButtons.Insert(Index, Button)
-
+            _Parent.ReArrange()
         End Sub
 
         Public Sub InsertRange(Start As Integer, Buttons As List(Of SYVIRELButton))
-            _Parent.InnerFlowButtons.InsertRange(Start, Buttons)
+            For Each Button As SYVIRELButton In Buttons
+                Insert(Start, Button)
+                Start += 1
+            Next
         End Sub
         ''' <summary>
         ''' Removes every control in the container, including the areas, since they share this
