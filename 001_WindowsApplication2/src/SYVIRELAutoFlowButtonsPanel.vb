@@ -488,9 +488,8 @@ Public Class SYVIRELAutoFlowButtonsPanel
     End Class
 
     ''' <summary>
-    ''' Settings for all buttons. Each setter stores its own copy, then compares with the shared
-    ''' value. Only when the shared value changes is it stored and pushed to every existing button
-    ''' of this panel.
+    ''' Settings for all buttons. Each setter stores its own copy and the shared value for buttons
+    ''' made later, and pushes the value to every existing button of this panel.
     ''' </summary>
     Public Class ButtonsSettings
         Dim _Font As Font
@@ -514,9 +513,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             _Parent = Parent
         End Sub
 
-        ''' <summary>
-        ''' No early exit here: the font is pushed to every button on each assignment.
-        ''' </summary>
         Public Property Font As Font
             Get
                 Return _Font
@@ -536,7 +532,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As Cursor)
                 _Cursor = value
-                If PanelVariables.ButtonsCursor = value Then Exit Property
                 PanelVariables.ButtonsCursor = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.Cursor = value
@@ -550,7 +545,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As Color)
                 _ForeColor = value
-                If PanelVariables.ButtonsForeColor = value Then Exit Property
                 PanelVariables.ButtonsForeColor = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.ForeColor = value
@@ -564,8 +558,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As Color)
                 _BackColor = value
-                If PanelVariables.ButtonsBackColor = value Then Exit Property
-
                 PanelVariables.ButtonsBackColor = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.BackColor = value
@@ -579,9 +571,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As Integer)
                 _Height = value
-                If PanelVariables.ButtonsHeight = value Then
-                    Exit Property
-                End If
                 PanelVariables.ButtonsHeight = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.Height = value
@@ -595,9 +584,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As Integer)
                 _Width = value
-                If PanelVariables.ButtonsWidth = value Then
-                    Exit Property
-                End If
                 PanelVariables.ButtonsWidth = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.Width = value
@@ -611,9 +597,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As Integer)
                 _Left = value
-                If PanelVariables.ButtonsLeft = value Then
-                    Exit Property
-                End If
                 PanelVariables.ButtonsLeft = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.Left = value
@@ -628,9 +611,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As RightToLeft)
                 _RightToLeft = value
-                If PanelVariables.ButtonsRightToLeft = value Then
-                    Exit Property
-                End If
                 PanelVariables.ButtonsRightToLeft = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.RightToLeft = value
@@ -644,9 +624,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As System.Drawing.ContentAlignment)
                 _ImageAlign = value
-                If PanelVariables.ButtonsImageAlign = value Then
-                    Exit Property
-                End If
                 PanelVariables.ButtonsImageAlign = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.ImageAlign = value
@@ -660,9 +637,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As Integer)
                 _ImageIndex = value
-                If PanelVariables.ButtonsImageIndex = value Then
-                    Exit Property
-                End If
                 PanelVariables.ButtonsImageIndex = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.ImageIndex = value
@@ -676,9 +650,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As String)
                 _ImageKey = value
-                If PanelVariables.ButtonsImageKey = value Then
-                    Exit Property
-                End If
                 PanelVariables.ButtonsImageKey = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.ImageKey = value
@@ -692,11 +663,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As ImageList)
                 _ImageList = value
-                ' Lists are compared by native handle. A Nothing value on either side skips the
-                ' comparison and is always applied.
-                If PanelVariables.ButtonsImageList IsNot Nothing AndAlso value IsNot Nothing AndAlso PanelVariables.ButtonsImageList.Handle = value.Handle Then
-                    Exit Property
-                End If
                 PanelVariables.ButtonsImageList = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.ImageList = value
@@ -710,9 +676,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As ContentAlignment)
                 _TextAlign = value
-                If PanelVariables.ButtonsTextAlign = value Then
-                    Exit Property
-                End If
                 PanelVariables.ButtonsTextAlign = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.TextAlign = value
@@ -726,9 +689,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As TextImageRelation)
                 _TextImageRelation = value
-                If PanelVariables.ButtonsTextImageRelation = value Then
-                    Exit Property
-                End If
                 PanelVariables.ButtonsTextImageRelation = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.TextImageRelation = value
@@ -829,7 +789,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As ImageLayout)
                 _BackgroundImageLayout = value
-                If PanelVariables.PanelsBackgroundImageLayout = value Then Exit Property
                 PanelVariables.PanelsBackgroundImageLayout = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.InnerPanel.BackgroundImageLayout = value
@@ -843,9 +802,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As Cursor)
                 _Cursor = value
-                If PanelVariables.PanelsCursor = value Then
-                    Exit Property
-                End If
                 PanelVariables.PanelsCursor = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.InnerPanel.Cursor = value
@@ -859,10 +815,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As Color)
                 _ForeColor = value
-                If PanelVariables.PanelsForeColor = value Then
-                    Exit Property
-                End If
-
                 PanelVariables.PanelsForeColor = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.InnerPanel.ForeColor = value
@@ -876,9 +828,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As Color)
                 _BackColor = value
-                If PanelVariables.PanelsBackColor = value Then
-                    Exit Property
-                End If
                 PanelVariables.PanelsBackColor = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.InnerPanel.BackColor = value
@@ -892,9 +841,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As Integer)
                 _Height = value
-                If PanelVariables.PanelsHeight = value Then
-                    Exit Property
-                End If
                 PanelVariables.PanelsHeight = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.InnerPanel.Height = value
@@ -908,9 +854,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As Integer)
                 _width = value
-                If PanelVariables.PanelsWidth = value Then
-                    Exit Property
-                End If
                 PanelVariables.PanelsWidth = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.InnerPanel.Width = value
@@ -924,9 +867,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As Integer)
                 _Left = value
-                If PanelVariables.PanelsLeft = value Then
-                    Exit Property
-                End If
                 PanelVariables.PanelsLeft = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.InnerPanel.Left = value
@@ -940,9 +880,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As RightToLeft)
                 _RightToLeft = value
-                If PanelVariables.PanelsRightToLeft = value Then
-                    Exit Property
-                End If
                 PanelVariables.PanelsRightToLeft = value
                 For Each PanelButton As SYVIRELButton In _Parent.InnerFlowButtons
                     PanelButton.InnerPanel.RightToLeft = value
@@ -1044,9 +981,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As Integer)
                 _Width = value
-                If PanelVariables.Width = value Then
-                    Exit Property
-                End If
                 PanelVariables.Width = value
                 _Parent.Width = value
             End Set
@@ -1058,9 +992,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As Integer)
                 _Height = value
-                If PanelVariables.Height = value Then
-                    Exit Property
-                End If
                 PanelVariables.Height = value
                 _Parent.Height = value
             End Set
@@ -1072,9 +1003,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As Color)
                 _BackColor = value
-                If PanelVariables.BackColor = value Then
-                    Exit Property
-                End If
                 PanelVariables.BackColor = value
                 _Parent.BackColor = value
             End Set
@@ -1086,9 +1014,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As Integer)
                 _Left = value
-                If PanelVariables.Left = value Then
-                    Exit Property
-                End If
                 PanelVariables.Left = value
                 _Parent.Left = value
             End Set
@@ -1101,9 +1026,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
             End Get
             Set(value As Integer)
                 _Top = value
-                If PanelVariables.Top = value Then
-                    Exit Property
-                End If
                 PanelVariables.Top = value
                 _Parent.Top = value
             End Set
@@ -1121,9 +1043,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
                 ' back, so No reads as False and Yes reads as True.
                 Dim NewRightToLeft As Windows.Forms.RightToLeft = If(value, Windows.Forms.RightToLeft.Yes, Windows.Forms.RightToLeft.No)
                 _RightToLeft = NewRightToLeft
-                If PanelVariables.RightToLeft = NewRightToLeft Then
-                    Exit Property
-                End If
                 PanelVariables.RightToLeft = NewRightToLeft
                 _Parent.RightToLeft = NewRightToLeft
             End Set
