@@ -27,6 +27,10 @@ Public Class AccordionTests
     Private Sub AssertStacked()
         For Index As Integer = 1 To Container.Buttons.Count - 1
             Dim Previous As Accordion.SYVIRELButton = Items(Index - 1)
+            If Not Previous.Visible Then
+                Assert.AreEqual(Previous.Top, Items(Index).Top, "Button " & Index & " takes the hidden one's place")
+                Continue For
+            End If
             Assert.AreEqual(If(Previous.InnerPanel.Visible, Previous.InnerPanel.Bottom, Previous.Bottom) + 1, Items(Index).Top, "Button " & Index)
             Assert.AreEqual(Items(Index).Bottom + 1, Items(Index).InnerPanel.Top)
         Next
@@ -41,6 +45,11 @@ Public Class AccordionTests
         For Index As Integer = 0 To 4
             Assert.AreEqual(Index = 0, Items(Index).InnerPanel.Visible)
         Next
+        AssertStacked()
+        ' After a click on the last button, a new one goes below its open area.
+        Items(4).PerformClick()
+        Items.Add(New Accordion.SYVIRELButton)
+        Container.Buttons.Add(Items(5))
         AssertStacked()
     End Sub
 
@@ -123,6 +132,10 @@ Public Class AccordionTests
         Assert.AreEqual(33, Items(0).Height)
         Assert.AreEqual(New Size(70, 120), Items(3).InnerPanel.Size)
         AssertStacked()
+        ' Hiding the open button closes its area too.
+        Container.Buttons.Hide(3)
+        Assert.IsFalse(Items(3).InnerPanel.Visible)
+        AssertStacked()
     End Sub
 
     <Test> Public Sub SettingsReachTheContainerButtonsAndAreas()
@@ -137,8 +150,13 @@ Public Class AccordionTests
         Assert.AreEqual(RightToLeft.Yes, Container.RightToLeft)
         Container.ButtonsSettings.width = 150
         Container.ButtonsSettings.ForeColor = Color.Blue
+        Container.ButtonsSettings.BackColor = Color.Green
+        Container.ButtonsSettings.Font = New Font(FontFamily.GenericSerif, 11)
+        Container.ButtonsSettings.Cursor = Cursors.Hand
         Container.PanelsSettings.Height = 60
         Container.PanelsSettings.BackColor = Color.Pink
+        Container.PanelsSettings.Cursor = Cursors.Cross
+        Container.PanelsSettings.BackgroundImage = New Bitmap(4, 4)
         Assert.AreEqual({150, 150}, {Items(0).Width, Items(4).Width})
         Assert.AreEqual(Color.Blue, Items(4).ForeColor)
         Assert.AreEqual({60, 60}, {Items(0).InnerPanel.Height, Items(4).InnerPanel.Height})
@@ -148,5 +166,17 @@ Public Class AccordionTests
         Assert.AreEqual(150, Later.Width)
         Assert.AreEqual(New Size(180, 60), Later.InnerPanel.Size)
         Assert.AreEqual(Color.Pink, Later.InnerPanel.BackColor)
+        Assert.AreEqual({Color.Blue, Color.Green}, {Later.ForeColor, Later.BackColor})
+        Assert.AreSame(Container.ButtonsSettings.Font, Later.Font)
+        Assert.AreEqual({Cursors.Hand, Cursors.Cross}, {Later.Cursor, Later.InnerPanel.Cursor})
+        Assert.AreSame(Container.PanelsSettings.BackgroundImage, Later.InnerPanel.BackgroundImage)
+        ' The Selected image in Graphical style, set before any button of that container exists.
+        Dim Empty As New Accordion.Panel(Host)
+        Empty.Settings.ButtonsStyle = Accordion.ButtonsStyle.Graphical
+        Try
+            Empty.ButtonsSettings.SelectedImage = Empty.ButtonsSettings.SelectedImage
+        Finally
+            Empty.Settings.ButtonsStyle = Accordion.ButtonsStyle.System
+        End Try
     End Sub
 End Class

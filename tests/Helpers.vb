@@ -9,6 +9,13 @@ Module Helpers
         Scratch.ButtonsSettings.width = 180
         Scratch.ButtonsSettings.Left = 0
         Scratch.ButtonsSettings.RightToLeft = RightToLeft.No
+        Scratch.ButtonsSettings.Font = Nothing
+        Scratch.ButtonsSettings.ForeColor = Color.Empty
+        Scratch.ButtonsSettings.BackColor = Color.Empty
+        Scratch.ButtonsSettings.Cursor = Nothing
+        Scratch.PanelsSettings.ForeColor = Color.Empty
+        Scratch.PanelsSettings.Cursor = Nothing
+        Scratch.PanelsSettings.BackgroundImage = Nothing
         Scratch.Settings.Left = 0
         Scratch.PanelsSettings.Height = 50
         Scratch.PanelsSettings.width = 180

@@ -101,8 +101,9 @@ Public Class SYVIRELAutoFlowButtonsPanel
         End Property
 
         ''' <summary>
-        ''' Size and colour of the area come from the shared values as they stand now. Later changes
-        ''' reach this button only through the settings classes.
+        ''' The button's font, colours and cursor, and the area's size, colours, cursor and image
+        ''' come from the shared values as they stand now. Later changes reach this button only
+        ''' through the settings classes.
         ''' </summary>
         Public Sub New()
             '' Panel Settings
@@ -114,6 +115,14 @@ Public Class SYVIRELAutoFlowButtonsPanel
             InnerPanel.Height = PanelVariables.PanelsHeight
             InnerPanel.Width = PanelVariables.PanelsWidth
             InnerPanel.BackColor = PanelVariables.PanelsBackColor
+            InnerPanel.ForeColor = PanelVariables.PanelsForeColor
+            InnerPanel.Cursor = PanelVariables.PanelsCursor
+            InnerPanel.BackgroundImage = PanelVariables.PanelsBackgroundImage
+            Me.Font = PanelVariables.ButtonsFont
+            Me.ForeColor = PanelVariables.ButtonsForeColor
+            Me.Cursor = PanelVariables.ButtonsCursor
+            ' An unset back colour is left alone, so the button keeps its system face.
+            If Not PanelVariables.ButtonsBackColor.IsEmpty Then Me.BackColor = PanelVariables.ButtonsBackColor
 
             If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
                 ' With no main image, the button keeps the system look even in Graphical style,
@@ -152,6 +161,7 @@ Public Class SYVIRELAutoFlowButtonsPanel
         ''' and press images are not applied to it.
         ''' </summary>
         Protected Overrides Sub OnMouseEnter(e As System.EventArgs)
+            MyBase.OnMouseEnter(e)
             If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
                 If PanelVariables.LayoutVeiw = LayoutView.SingleView Then
                     If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
@@ -160,7 +170,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
                 End If
                 Me.BackgroundImage = StateImages.OverImage
             End If
-            MyBase.OnMouseEnter(e)
         End Sub
 
         ''' <summary>
@@ -186,6 +195,7 @@ Public Class SYVIRELAutoFlowButtonsPanel
         ''' Shows the Down image while pressed; the same exception for the open button applies.
         ''' </summary>
         Protected Overrides Sub OnMouseDown(mevent As System.Windows.Forms.MouseEventArgs)
+            MyBase.OnMouseDown(mevent)
             If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
 
                 If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
@@ -197,13 +207,13 @@ Public Class SYVIRELAutoFlowButtonsPanel
                 End If
                 Me.BackgroundImage = StateImages.DownImage
             End If
-            MyBase.OnMouseDown(mevent)
         End Sub
 
         ''' <summary>
         ''' Goes back to the Over image because the pointer is still on the button.
         ''' </summary>
         Protected Overrides Sub OnMouseUp(mevent As System.Windows.Forms.MouseEventArgs)
+            MyBase.OnMouseUp(mevent)
             If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
 
                 If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
@@ -215,7 +225,6 @@ Public Class SYVIRELAutoFlowButtonsPanel
                 End If
                 Me.BackgroundImage = StateImages.OverImage
             End If
-            MyBase.OnMouseUp(mevent)
         End Sub
 
         ''' <summary>
@@ -330,11 +339,13 @@ Public Class SYVIRELAutoFlowButtonsPanel
             ' previous area if that area is visible, otherwise one pixel below the previous
             ' button. Example with 20-pixel buttons and 50-pixel areas: button 0 at 0 ends at
             ' 20; its area at 21 ends at 71; button 1 goes to 72, or to 21 if area 0 is
-            ' hidden.
+            ' hidden. A button hidden in a shown container gives its place to the next one.
             For SenderCurrentIndex As Int16 = 1 To (Buttons.Count - 1)
                 Dim CurrentSender As SYVIRELButton = InnerFlowButtons.Item(SenderCurrentIndex - 1)
                 If CurrentSender IsNot Nothing Then
-                    If CurrentSender.InnerPanel.Visible = True Then
+                    If Visible = True AndAlso CurrentSender.Visible = False Then
+                        InnerFlowButtons(SenderCurrentIndex).Top = CurrentSender.Top
+                    ElseIf CurrentSender.InnerPanel.Visible = True Then
                         InnerFlowButtons(SenderCurrentIndex).Top = CurrentSender.InnerPanel.Bottom + 1
                     Else
                         InnerFlowButtons(SenderCurrentIndex).Top = CurrentSender.Bottom + 1
@@ -364,10 +375,10 @@ Public Class SYVIRELAutoFlowButtonsPanel
                 Button.Height = PanelVariables.ButtonsHeight
 
                 If PanelVariables.LayoutVeiw = LayoutView.SingleView Then
-                    ' In SingleView only the first button's area starts open. The second button
-                    ' goes below that area, and later ones go straight below the previous button
-                    ' because their areas are hidden.
-                    If _Parent.Buttons.Count = 1 Then
+                    ' In SingleView only the open button's area is visible, the first one's until
+                    ' a click. The new button goes below that area if the last button owns it, and
+                    ' otherwise straight below the last button, whose area is hidden.
+                    If _Parent.InnerFlowButtons.Item(_Parent.Buttons.Count - 1) Is _Parent.PreViewedButton Then
                         Button.Top = (_Parent.InnerFlowButtons.Item(_Parent.Buttons.Count - 1).InnerPanel.Bottom + 1)
                     Else
                         Button.Top = (_Parent.InnerFlowButtons.Item(_Parent.Buttons.Count - 1).Bottom + 1)
@@ -411,6 +422,7 @@ Public Class SYVIRELAutoFlowButtonsPanel
         Public Sub Hide(Index As Integer)
             If Index >= _Parent.Buttons.Count Then Exit Sub
             _Parent.InnerFlowButtons.Item(Index).Hide()
+            _Parent.InnerFlowButtons.Item(Index).InnerPanel.Hide()
             _Parent.ReArrange()
         End Sub
         Public ReadOnly Property Count As Integer
@@ -747,7 +759,7 @@ Public Class SYVIRELAutoFlowButtonsPanel
             Set(value As Image)
                 StateImages.SelecedImage = value
                 If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
-                    If PanelVariables.LayoutVeiw = LayoutView.SingleView Then _Parent.PreViewedButton.BackgroundImage = value
+                    If PanelVariables.LayoutVeiw = LayoutView.SingleView AndAlso Not _Parent.PreViewedButton Is Nothing Then _Parent.PreViewedButton.BackgroundImage = value
                 End If
             End Set
         End Property
@@ -920,10 +932,10 @@ Public Class SYVIRELAutoFlowButtonsPanel
                     Exit Property
                 End If
                 PanelVariables.LayoutVeiw = value
-                ' Clears the Selected image from the previously open button, before the areas are
-                ' reset.
+                ' Leaving SingleView clears the Selected image from the button that was open, before
+                ' the areas are reset.
                 If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
-                    If PanelVariables.LayoutVeiw = LayoutView.SingleView Then
+                    If value = LayoutView.MultiView Then
                         If Not _Parent.PreViewedButton Is Nothing Then _Parent.PreViewedButton.BackgroundImage = StateImages.MainImage
                     End If
                 End If
