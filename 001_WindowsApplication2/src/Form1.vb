@@ -103,7 +103,7 @@ Public Class Form1
     End Sub
 
     Private Sub PS_Backcolor_Pic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PS_Backcolor_Pic.Click
-        PS_Backcolor_Pic.BackColor = GetColor()
+        PS_Backcolor_Pic.BackColor = GetColor(PS_Backcolor_Pic.BackColor)
     End Sub
 
     Private Sub PS_Width_Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PS_Width_Apply.Click
@@ -150,7 +150,7 @@ Public Class Form1
         TestPanel.RightToLeft = CType([Enum].Parse(GetType(RightToLeft), CStr(PS_RTL_ComboBox.SelectedItem)), RightToLeft)
     End Sub
     Private Sub BS_Forecolor_Pic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BS_Forecolor_Pic.Click
-        BS_Forecolor_Pic.BackColor = GetColor()
+        BS_Forecolor_Pic.BackColor = GetColor(BS_Forecolor_Pic.BackColor)
     End Sub
 
     Private Sub BS_Forecolor_Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BS_Forecolor_Apply.Click
@@ -158,7 +158,7 @@ Public Class Form1
     End Sub
 
     Private Sub BS_Backcolor_Pic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BS_Backcolor_Pic.Click
-        BS_Backcolor_Pic.BackColor = GetColor()
+        BS_Backcolor_Pic.BackColor = GetColor(BS_Backcolor_Pic.BackColor)
     End Sub
 
     Private Sub BS_Backcolor_Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BS_Backcolor_Apply.Click
@@ -241,7 +241,7 @@ Public Class Form1
     End Sub
 
     Private Sub BS_MainImage_Browse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BS_MainImage_Browse.Click
-        BS_MainImage_Pic.BackgroundImage = GetImage(BS_MainImage_TXT)
+        BS_MainImage_Pic.BackgroundImage = GetImage(BS_MainImage_TXT, BS_MainImage_Pic.BackgroundImage)
     End Sub
 
     Private Sub BS_MainImage_Pic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BS_MainImage_Pic.Click
@@ -255,7 +255,7 @@ Public Class Form1
     End Sub
 
     Private Sub BS_OverImage_Browse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BS_OverImage_Browse.Click
-        BS_OverImage_Pic.BackgroundImage = GetImage(BS_OverImage_TXT)
+        BS_OverImage_Pic.BackgroundImage = GetImage(BS_OverImage_TXT, BS_OverImage_Pic.BackgroundImage)
     End Sub
 
     Private Sub BS_OverImage_Pic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BS_OverImage_Pic.Click
@@ -267,7 +267,7 @@ Public Class Form1
     End Sub
 
     Private Sub BS_DownImage_Browse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BS_DownImage_Browse.Click
-        BS_DownImage_Pic.BackgroundImage = GetImage(BS_DownImage_TXT)
+        BS_DownImage_Pic.BackgroundImage = GetImage(BS_DownImage_TXT, BS_DownImage_Pic.BackgroundImage)
     End Sub
 
     Private Sub BS_DownImage_Pic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BS_DownImage_Pic.Click
@@ -279,7 +279,7 @@ Public Class Form1
     End Sub
 
     Private Sub BS_SelectedImage_Browse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BS_SelectedImage_Browse.Click
-        BS_SelectedImage_Pic.BackgroundImage = GetImage(BS_SelectedImage_TXT)
+        BS_SelectedImage_Pic.BackgroundImage = GetImage(BS_SelectedImage_TXT, BS_SelectedImage_Pic.BackgroundImage)
     End Sub
 
     Private Sub BS_SelectedImage_Pic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BS_SelectedImage_Pic.Click
@@ -291,7 +291,7 @@ Public Class Form1
     End Sub
 
     Private Sub INP_BackgroundImage_Browse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INP_BackgroundImage_Browse.Click
-        INP_BackgroundImage_PIC.BackgroundImage = GetImage(INP_BackgroundImage_TXT)
+        INP_BackgroundImage_PIC.BackgroundImage = GetImage(INP_BackgroundImage_TXT, INP_BackgroundImage_PIC.BackgroundImage)
     End Sub
 
     Private Sub INP_BackgroundImage_PIC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INP_BackgroundImage_PIC.Click
@@ -311,7 +311,7 @@ Public Class Form1
     End Sub
 
     Private Sub INP_Forecolor_Pic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INP_Forecolor_Pic.Click
-        INP_Forecolor_Pic.BackColor = GetColor()
+        INP_Forecolor_Pic.BackColor = GetColor(INP_Forecolor_Pic.BackColor)
     End Sub
 
     Private Sub INP_Forecolor_Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INP_Forecolor_Apply.Click
@@ -319,7 +319,7 @@ Public Class Form1
     End Sub
 
     Private Sub INP_Backcolor_Pic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INP_Backcolor_Pic.Click
-        INP_Backcolor_Pic.BackColor = GetColor()
+        INP_Backcolor_Pic.BackColor = GetColor(INP_Backcolor_Pic.BackColor)
     End Sub
 
     Private Sub INP_Backcolor_Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles INP_Backcolor_Apply.Click
@@ -361,21 +361,18 @@ Public Class Form1
     Private Sub Exit_BTN_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Exit_BTN.Click
         End
     End Sub
-    Private Function GetColor() As Color
-        ' The dialog result is not checked, so Cancel returns the colour the dialog already holds.
-        ' Before any pick that colour is Black.
-        ColorDialog1.ShowDialog()
+    Private Function GetColor(ByVal Current As Color) As Color
+        ' Cancel keeps the colour the swatch already shows.
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Return Current
         Return ColorDialog1.Color
     End Function
-    Private Function GetImage(ByVal TextBox As TextBox) As Image
+    Private Function GetImage(ByVal TextBox As TextBox, ByVal Current As Image) As Image
         ' With these checks set, OK cannot return a path to a file that does not exist.
         OpenFileDialog1.CheckFileExists = True
         OpenFileDialog1.CheckPathExists = True
         OpenFileDialog1.Filter = "JPG Images (*.jpeg) |*.jpg| PNG Images (*.png) |*.png| BMP Images (*.bmp)|*.bmp| All Files | *.*"
-        ' The dialog result is not checked. After Cancel, FileName keeps its previous value, so an
-        ' earlier file is loaded again. Before any pick the value is the designer's
-        ' "OpenFileDialog1", which fails to load.
-        OpenFileDialog1.ShowDialog()
+        ' Cancel keeps the preview image and the path text as they are.
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Return Current
         Try
             ' Image.FromFile keeps the file open for as long as the image is alive.
             Dim Image As Image = Image.FromFile(OpenFileDialog1.FileName)
