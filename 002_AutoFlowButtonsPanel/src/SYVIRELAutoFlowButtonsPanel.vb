@@ -533,26 +533,30 @@ Public Class SYVIRELAutoFlowButtonsPanel
         End Sub
 
         ''' <summary>
-        ''' Index must be from 0 to Count - 1. The Click handler from AddButton stays attached to
-        ''' the removed button.
+        ''' Index must be from 0 to Count - 1. A Click handler from AddButton is detached from the
+        ''' removed button.
         ''' </summary>
         Public Sub RemoveButton(ByVal index As Integer)
+            RemoveHandler Me.Buttons(index).Click, AddressOf ArrangeAll
             Me.Buttons.RemoveAt(index)
         End Sub
 
         ''' <summary>
         ''' Removes only the first occurrence, matched by reference because SYVIRELButton does not
-        ''' override Equals. A button not in the list is ignored without error, and any Click
-        ''' handler from AddButton stays attached.
+        ''' override Equals. A button not in the list is ignored without error; a removed one loses
+        ''' a Click handler from AddButton.
         ''' </summary>
         Public Sub RemoveButton(ByVal Button As SYVIRELButton)
-            Me.Buttons.Remove(Button)
+            If Me.Buttons.Remove(Button) Then RemoveHandler Button.Click, AddressOf ArrangeAll
         End Sub
 
         ''' <summary>
-        ''' Empties the list without detaching the Click handlers that AddButton attached.
+        ''' Empties the list and detaches the Click handlers that AddButton attached.
         ''' </summary>
         Public Sub Clear()
+            For Each Button As SYVIRELButton In Me.Buttons
+                RemoveHandler Button.Click, AddressOf ArrangeAll
+            Next
             Me.Buttons.Clear()
         End Sub
     End Class
