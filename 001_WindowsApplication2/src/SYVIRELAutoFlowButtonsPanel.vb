@@ -164,9 +164,7 @@ Public Class SYVIRELAutoFlowButtonsPanel
             MyBase.OnMouseEnter(e)
             If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
                 If PanelVariables.LayoutVeiw = LayoutView.SingleView Then
-                    If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
-                        If InnerPanel.Visible = True Then Exit Sub
-                    End If
+                    If InnerPanel.Visible = True Then Exit Sub
                 End If
                 Me.BackgroundImage = StateImages.OverImage
             End If
@@ -179,13 +177,8 @@ Public Class SYVIRELAutoFlowButtonsPanel
         Protected Overrides Sub OnMouseLeave(e As System.EventArgs)
             MyBase.OnMouseLeave(e)
             If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
-
-                If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
-                    If PanelVariables.LayoutVeiw = LayoutView.SingleView Then
-                        If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
-                            If InnerPanel.Visible = True Then Exit Sub
-                        End If
-                    End If
+                If PanelVariables.LayoutVeiw = LayoutView.SingleView Then
+                    If InnerPanel.Visible = True Then Exit Sub
                 End If
                 Me.BackgroundImage = StateImages.MainImage
             End If
@@ -197,13 +190,8 @@ Public Class SYVIRELAutoFlowButtonsPanel
         Protected Overrides Sub OnMouseDown(mevent As System.Windows.Forms.MouseEventArgs)
             MyBase.OnMouseDown(mevent)
             If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
-
-                If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
-                    If PanelVariables.LayoutVeiw = LayoutView.SingleView Then
-                        If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
-                            If InnerPanel.Visible = True Then Exit Sub
-                        End If
-                    End If
+                If PanelVariables.LayoutVeiw = LayoutView.SingleView Then
+                    If InnerPanel.Visible = True Then Exit Sub
                 End If
                 Me.BackgroundImage = StateImages.DownImage
             End If
@@ -215,13 +203,8 @@ Public Class SYVIRELAutoFlowButtonsPanel
         Protected Overrides Sub OnMouseUp(mevent As System.Windows.Forms.MouseEventArgs)
             MyBase.OnMouseUp(mevent)
             If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
-
-                If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
-                    If PanelVariables.LayoutVeiw = LayoutView.SingleView Then
-                        If PanelVariables.ButtonsStyle = ButtonsStyle.Graphical Then
-                            If InnerPanel.Visible = True Then Exit Sub
-                        End If
-                    End If
+                If PanelVariables.LayoutVeiw = LayoutView.SingleView Then
+                    If InnerPanel.Visible = True Then Exit Sub
                 End If
                 Me.BackgroundImage = StateImages.OverImage
             End If
