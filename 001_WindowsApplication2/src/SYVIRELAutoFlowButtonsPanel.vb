@@ -323,19 +323,19 @@ Public Class SYVIRELAutoFlowButtonsPanel
             ' button. Example with 20-pixel buttons and 50-pixel areas: button 0 at 0 ends at
             ' 20; its area at 21 ends at 71; button 1 goes to 72, or to 21 if area 0 is
             ' hidden. A button hidden in a shown container gives its place to the next one.
-            For SenderCurrentIndex As Int16 = 1 To (Buttons.Count - 1)
-                Dim CurrentSender As SYVIRELButton = InnerFlowButtons.Item(SenderCurrentIndex - 1)
-                If CurrentSender IsNot Nothing Then
-                    If Visible = True AndAlso CurrentSender.Visible = False Then
-                        InnerFlowButtons(SenderCurrentIndex).Top = CurrentSender.Top
-                    ElseIf CurrentSender.InnerPanel.Visible = True Then
-                        InnerFlowButtons(SenderCurrentIndex).Top = CurrentSender.InnerPanel.Bottom + 1
+            For ButtonIndex As Int16 = 1 To (Buttons.Count - 1)
+                Dim PreviousButton As SYVIRELButton = InnerFlowButtons.Item(ButtonIndex - 1)
+                If PreviousButton IsNot Nothing Then
+                    If Visible = True AndAlso PreviousButton.Visible = False Then
+                        InnerFlowButtons(ButtonIndex).Top = PreviousButton.Top
+                    ElseIf PreviousButton.InnerPanel.Visible = True Then
+                        InnerFlowButtons(ButtonIndex).Top = PreviousButton.InnerPanel.Bottom + 1
                     Else
-                        InnerFlowButtons(SenderCurrentIndex).Top = CurrentSender.Bottom + 1
+                        InnerFlowButtons(ButtonIndex).Top = PreviousButton.Bottom + 1
                     End If
                 End If
                 ' The area is moved after its button so it follows the new position.
-                InnerFlowButtons(SenderCurrentIndex).InnerPanel.Top = InnerFlowButtons(SenderCurrentIndex).Bottom + 1
+                InnerFlowButtons(ButtonIndex).InnerPanel.Top = InnerFlowButtons(ButtonIndex).Bottom + 1
             Next
         End Sub
     End Class
